@@ -7,7 +7,8 @@ Imports System.Windows.Forms
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public dir, pianetinani As String
+    Public dir, pianetinani, pianeta, satellite As String
+    Public foto As Integer
 
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
 

@@ -24,8 +24,120 @@ Partial Public Class Form1
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
     Friend WithEvents Button44 As System.Windows.Forms.Button
     Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox20 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox19 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox25 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Button31 As System.Windows.Forms.Button
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Takes the folder from the assembly's own location rather than the current directory. The
         ' data files are then found beside the program however it was started. LocalPath turns the
         ' file URI into a plain Windows path.
@@ -52,7 +164,7 @@ Partial Public Class Form1
         Panel19.Dock = DockStyle.Fill
     End Sub
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         Dim rect As Rectangle
         rect = Screen.PrimaryScreen.Bounds
         ' This tests the orientation of the primary screen, not the size of the form. Panel19 is
@@ -68,12 +180,12 @@ Partial Public Class Form1
     ''' <summary>
     ''' Swapping the two picture boxes gives a pressed look while the button is held down.
     ''' </summary>
-    Private Sub PictureBox3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseDown
         PictureBox3.Visible = False
         PictureBox2.Visible = True
     End Sub
 
-    Private Sub PictureBox3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseUp
         PictureBox2.Visible = False
         PictureBox3.Visible = True
         ' The exit happens on release, after the normal image is restored. Pressing and then
@@ -81,12 +193,12 @@ Partial Public Class Form1
         Application.Exit()
     End Sub
 
-    Private Sub PictureBox5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseDown
         PictureBox5.Visible = False
         PictureBox4.Visible = True
     End Sub
 
-    Private Sub PictureBox5_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox5_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseUp
         PictureBox4.Visible = False
         PictureBox5.Visible = True
         ' On release, the main menu panel is brought back.
@@ -96,12 +208,12 @@ Partial Public Class Form1
 #Region "Sistema Solare"
 #Region "Sole"
     'SISTEMA SOLARE
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         'CLOSE INFO
         Panel1.Visible = False
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'SISTEM INFO
         Panel1.Visible = True
         Panel2.Visible = False
@@ -113,23 +225,23 @@ Partial Public Class Form1
         sr.Close()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'SOLE
         Panel2.Visible = False
         Panel3.Visible = True
         ' Resets the cycle so the first Sun photo and the index agree. The next press of Button12
         ' then shows sole1.
         foto = 0
-        PictureBox6.Image = New Bitmap(dir & "\sole0.jpg")
+        PictureBox6.Image = New Bitmap(dir & "/sole0.jpg")
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         'PIANETI
         Panel6.Visible = True
         Panel2.Visible = False
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         'SATELLITI
         Panel9.Visible = True
         Panel2.Visible = False
@@ -144,7 +256,7 @@ Partial Public Class Form1
         ComboBox8.SelectedItem = "<NEPTUNE>"
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         'VISCOMETE
         Panel12.Visible = True
         Panel2.Visible = False
@@ -153,7 +265,7 @@ Partial Public Class Form1
         vicomete()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         'ASTEROIDI
         Panel14.Visible = True
         Panel2.Visible = False
@@ -162,7 +274,7 @@ Partial Public Class Form1
         ComboBox1.SelectedItem = "<Asteroids>"
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Panel2.Visible = False
         Panel16.Visible = True
     End Sub
@@ -171,12 +283,12 @@ Partial Public Class Form1
         Panel2.Visible = False
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         'SOLE CLOSE
         Panel3.Visible = False
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         'SOLE PICTURE +
         foto += 1
         ' Photos are numbered 0 to 4, so the sixth press wraps back to the first. Adding a photo
@@ -193,23 +305,23 @@ Partial Public Class Form1
     Private Sub vissole()
         Select Case foto
             Case 0
-                PictureBox6.Image = New Bitmap(dir & "\sole0.jpg")
+                PictureBox6.Image = New Bitmap(dir & "/sole0.jpg")
             Case 1
-                PictureBox6.Image = New Bitmap(dir & "\sole1.jpg")
+                PictureBox6.Image = New Bitmap(dir & "/sole1.jpg")
             Case 2
-                PictureBox6.Image = New Bitmap(dir & "\sole2.jpg")
+                PictureBox6.Image = New Bitmap(dir & "/sole2.jpg")
             Case 3
-                PictureBox6.Image = New Bitmap(dir & "\sole3.jpg")
+                PictureBox6.Image = New Bitmap(dir & "/sole3.jpg")
             Case 4
-                PictureBox6.Image = New Bitmap(dir & "\sole4.jpg")
+                PictureBox6.Image = New Bitmap(dir & "/sole4.jpg")
         End Select
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Panel4.Visible = True
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         'INFO SOL
         Panel5.Visible = True
         Dim sr As New StreamReader(dir & "\sol.txt")
@@ -217,25 +329,25 @@ Partial Public Class Form1
         sr.Close()
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         'INFO SOL CLOSE
         Panel4.Visible = False
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         'INFO SOL CLOSE
         Panel5.Visible = False
     End Sub
 #End Region
 #Region "Pianeti"
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         'PIANETI CLOSE
         Panel6.Visible = False
 
     End Sub
 
-    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
         '*****MERCURIO******
         pianeta = "mercurio"
         ' Starts each planet at its first photo. Otherwise the index left over from the previous
@@ -246,7 +358,7 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
         '******VENERE******
         pianeta = "venere"
         foto = 0
@@ -255,7 +367,7 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
         '******TERRA******
         pianeta = "terra"
         foto = 0
@@ -264,7 +376,7 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         '******MARTE*****
         pianeta = "marte"
         foto = 0
@@ -273,7 +385,7 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
         '*****GIOVE******
         pianeta = "giove"
         foto = 0
@@ -282,7 +394,7 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
         '****SATURNO*****
         pianeta = "saturno"
         foto = 0
@@ -291,7 +403,7 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
         '****URANO****
         pianeta = "urano"
         foto = 0
@@ -300,7 +412,7 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
         '******NETTUNO*****
         pianeta = "nettuno"
         foto = 0
@@ -309,12 +421,12 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         'CLOSE PIANETA
         Panel7.Visible = False
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         'VIEW MORE
         foto += 1
         ' Same five-photo cycle as the Sun. The limit must agree with the Cases in vispianet.
@@ -324,7 +436,7 @@ Partial Public Class Form1
         vispianet()
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         'INFO
         Panel8.Visible = True
         ' Cleared first so that a pianeta value matching no case leaves the box empty rather than
@@ -378,7 +490,7 @@ Partial Public Class Form1
     ''' This shares Panel8 and TextBox4 with Button18. Only Label17's caption ("Info" versus "Data")
     ''' and the chosen file tell the two views apart.
     ''' </summary>
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         'INFO
         Panel8.Visible = True
         TextBox4.Text = ""
@@ -434,19 +546,19 @@ Partial Public Class Form1
         'visualizza foto
         Select Case foto
             Case 0
-                PictureBox15.Image = New Bitmap(dir & "\" & pianeta & "0.jpg")
+                PictureBox15.Image = New Bitmap(dir & "/" & pianeta & "0.jpg")
             Case 1
-                PictureBox15.Image = New Bitmap(dir & "\" & pianeta & "1.jpg")
+                PictureBox15.Image = New Bitmap(dir & "/" & pianeta & "1.jpg")
             Case 2
-                PictureBox15.Image = New Bitmap(dir & "\" & pianeta & "2.jpg")
+                PictureBox15.Image = New Bitmap(dir & "/" & pianeta & "2.jpg")
             Case 3
-                PictureBox15.Image = New Bitmap(dir & "\" & pianeta & "3.jpg")
+                PictureBox15.Image = New Bitmap(dir & "/" & pianeta & "3.jpg")
             Case 4
-                PictureBox15.Image = New Bitmap(dir & "\" & pianeta & "4.jpg")
+                PictureBox15.Image = New Bitmap(dir & "/" & pianeta & "4.jpg")
         End Select
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         'CLOSE
         Panel8.Visible = False
 
@@ -454,12 +566,12 @@ Partial Public Class Form1
 #End Region
 #Region "Satelliti"
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         'CLOSE
         Panel9.Visible = False
     End Sub
 
-    Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         ' SelectedItem is an Object and becomes a string here. The chosen text is used as both the
         ' panel title and the current moon name.
         satellite = ComboBox3.SelectedItem
@@ -475,7 +587,7 @@ Partial Public Class Form1
         vissatellite()
     End Sub
 
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         satellite = ComboBox4.SelectedItem
         If satellite = "<MARS>" Then
             Exit Sub
