@@ -20,6 +20,10 @@ Module Ui
         Raise(f, name, "OnClick", EventArgs.Empty)
     End Sub
 
+    Sub Mouse(f As Form1, name As String, method As String)
+        Raise(f, name, method, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+    End Sub
+
     Sub Choose(f As Form1, combo As String, item As String)
         Ctl(Of ComboBox)(f, combo).SelectedItem = item
     End Sub

@@ -14,10 +14,10 @@ Public Class WindowTests
     <Fact>
     Public Sub MenuShowsThePressedPictureThenTheMenu()
         Using f = Open()
-            Raise(f, "PictureBox5", "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Mouse(f, "PictureBox5", "OnMouseDown")
             Assert.True(Shown(f, "PictureBox4"))
             Assert.False(Shown(f, "PictureBox5"))
-            Raise(f, "PictureBox5", "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Mouse(f, "PictureBox5", "OnMouseUp")
             Assert.True(Shown(f, "Panel2"))
             Assert.True(Shown(f, "PictureBox5"))
             Assert.False(Shown(f, "PictureBox4"))
@@ -27,9 +27,9 @@ Public Class WindowTests
     <Fact>
     Public Sub ExitShowsThePressedPictureThenCloses()
         Dim f = Open()
-        Raise(f, "PictureBox3", "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Mouse(f, "PictureBox3", "OnMouseDown")
         Assert.True(Shown(f, "PictureBox2"))
-        Raise(f, "PictureBox3", "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Mouse(f, "PictureBox3", "OnMouseUp")
         Assert.False(f.Visible)
         f.Dispose()
     End Sub
