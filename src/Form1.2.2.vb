@@ -5,11 +5,10 @@ Partial Public Class Form1
 
 
     Private Sub ComboBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox5.SelectedIndexChanged
-        ' The shared satellite field is set before the placeholder check. After the "<JUPITER>"
-        ' header is chosen, it holds that header text, and Button24 and Button25 build their file
-        ' names from it.
+        ' The placeholder check comes before the shared satellite field is set, so choosing the
+        ' "<JUPITER>" header leaves the moon that Panel10, Button24 and Button25 still show.
+        If ComboBox5.SelectedItem = "<JUPITER>" Then Exit Sub
         satellite = ComboBox5.SelectedItem
-        If satellite = "<JUPITER>" Then Exit Sub
         ' The panel and caption are updated before the image is loaded. If the Bitmap constructor
         ' throws because the file is missing, the panel is already showing the new name.
         Panel10.Visible = True
@@ -33,8 +32,8 @@ Partial Public Class Form1
     Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
         ' Same scheme as ComboBox5: moons without a picture are listed explicitly, and "<SATURN>"
         ' is the header entry that does nothing.
+        If ComboBox6.SelectedItem = "<SATURN>" Then Exit Sub
         satellite = ComboBox6.SelectedItem
-        If satellite = "<SATURN>" Then Exit Sub
         Panel10.Visible = True
         Label19.Text = satellite
         If satellite = "Siarnaq" Then
@@ -56,8 +55,8 @@ Partial Public Class Form1
     End Sub
     Private Sub ComboBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged
         ' Same scheme as ComboBox5, with "<URANUS>" as the header entry.
+        If ComboBox7.SelectedItem = "<URANUS>" Then Exit Sub
         satellite = ComboBox7.SelectedItem
-        If satellite = "<URANUS>" Then Exit Sub
         Panel10.Visible = True
         Label19.Text = satellite
         If satellite = "Sycorax" Then
@@ -87,8 +86,8 @@ Partial Public Class Form1
     End Sub
     Private Sub ComboBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8.SelectedIndexChanged
         ' Same scheme as ComboBox5, with "<NEPTUNE>" as the header entry.
+        If ComboBox8.SelectedItem = "<NEPTUNE>" Then Exit Sub
         satellite = ComboBox8.SelectedItem
-        If satellite = "<NEPTUNE>" Then Exit Sub
         Panel10.Visible = True
         Label19.Text = satellite
         If satellite = "Halimede" Then

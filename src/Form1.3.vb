@@ -519,12 +519,12 @@ Partial Public Class Form1
 
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
 
-        ' The selected item's text is used as the moon name and as Label19's title.
-        satellite = ComboBox3.SelectedItem
-
         ' The placeholder is set in code when the moons screen opens, so this exit keeps that
         ' reset from opening Panel10.
-        If satellite = "<TERRA>" Then Exit Sub
+        If ComboBox3.SelectedItem = "<TERRA>" Then Exit Sub
+
+        ' The selected item's text is used as the moon name and as Label19's title.
+        satellite = ComboBox3.SelectedItem
 
         Panel10.Visible = True
         Label19.Text = satellite
@@ -534,10 +534,10 @@ Partial Public Class Form1
 
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
 
-        satellite = ComboBox4.SelectedItem
-
         ' This is the same placeholder guard as in ComboBox3, using the Mars list's placeholder.
-        If satellite = "<MARTE>" Then Exit Sub
+        If ComboBox4.SelectedItem = "<MARTE>" Then Exit Sub
+
+        satellite = ComboBox4.SelectedItem
 
         Panel10.Visible = True
         Label19.Text = satellite

@@ -572,14 +572,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
+        ' The placeholder entry names the planet, not a moon. It must match the list item text
+        ' exactly, or choosing it opens the detail panel with the heading as its title.
+        If ComboBox3.SelectedItem = "<EARTH>" Then
+            Exit Sub
+        End If
         ' SelectedItem is an Object and becomes a string here. The chosen text is used as both the
         ' panel title and the current moon name.
         satellite = ComboBox3.SelectedItem
-        ' The placeholder entry names the planet, not a moon. It must match the list item text
-        ' exactly, or choosing it opens the detail panel with the heading as its title.
-        If satellite = "<EARTH>" Then
-            Exit Sub
-        End If
         ' The panel is made visible before its contents are filled, so it shows at once even if
         ' loading the image fails.
         Panel10.Visible = True
@@ -588,10 +588,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
-        satellite = ComboBox4.SelectedItem
-        If satellite = "<MARS>" Then
+        If ComboBox4.SelectedItem = "<MARS>" Then
             Exit Sub
         End If
+        satellite = ComboBox4.SelectedItem
         Panel10.Visible = True
         Label19.Text = satellite
         vissatellite()

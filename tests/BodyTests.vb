@@ -15,6 +15,9 @@ Public Class BodyTests
             Assert.True(Shown(f, "Panel10"))
             Assert.Equal("Io", Text(f, "Label19"))
             Assert.Equal(140, Red(f, "PictureBox24"))
+            ' Choosing the list's header while Io is open leaves Io's texts.
+            Choose(f, "ComboBox5", "<JUPITER>")
+            ShowsText(f, "Button24", "Label20", "Io Data", "TextBox5", "Iodat.txt")
             Choose(f, "ComboBox8", "Psamathe")
             Assert.Equal("Psamathe", Text(f, "Label19"))
             Assert.Equal(141, Red(f, "PictureBox24"))
