@@ -142,6 +142,7 @@ Partial Public Class Form1
     End Sub
     Private Sub vicomete()
         ' Any foto outside 0 to 8 matches no Case, so the picture and caption stay as they were.
+        Dim old As Image = PictureBox25.Image
         Select Case foto
             Case 0 : PictureBox25.Image = New Bitmap(dir & "/" & "Encke.jpg")
                 Label22.Text = "2P/Encke"
@@ -162,6 +163,8 @@ Partial Public Class Form1
             Case 8 : PictureBox25.Image = New Bitmap(dir & "/" & "IkeyaSeki.jpg")
                 Label22.Text = "Ikeya-Seki"
         End Select
+        ' The replaced photo is disposed now, so its memory and file are not held until a collection.
+        If old IsNot Nothing AndAlso old IsNot PictureBox25.Image Then old.Dispose()
     End Sub
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         foto = foto + 1

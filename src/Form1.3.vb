@@ -119,7 +119,10 @@ Partial Public Class Form1
         ' from its first photo.
         foto = 0
         ' This loads the same file vissole loads for foto = 0.
+        Dim old As Image = PictureBox6.Image
         PictureBox6.Image = New Bitmap(dir & "\sole0.jpg")
+        ' The replaced photo is disposed now, so its memory and file are not held until a collection.
+        If old IsNot Nothing Then old.Dispose()
 
     End Sub
 
@@ -201,6 +204,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub vissole()
 
+        Dim old As Image = PictureBox6.Image
         Select Case foto
             Case 0
                 PictureBox6.Image = New Bitmap(dir & "\sole0.jpg")
@@ -213,6 +217,8 @@ Partial Public Class Form1
             Case 4
                 PictureBox6.Image = New Bitmap(dir & "\sole4.jpg")
         End Select
+        ' The replaced photo is disposed now, so its memory and file are not held until a collection.
+        If old IsNot Nothing AndAlso old IsNot PictureBox6.Image Then old.Dispose()
 
     End Sub
 
@@ -489,6 +495,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub vispianet()
 
+        Dim old As Image = PictureBox15.Image
         Select Case foto
             Case 0
                 PictureBox15.Image = New Bitmap(dir & "\" & pianeta & "0.jpg")
@@ -501,6 +508,8 @@ Partial Public Class Form1
             Case 4
                 PictureBox15.Image = New Bitmap(dir & "\" & pianeta & "4.jpg")
         End Select
+        ' The replaced photo is disposed now, so its memory and file are not held until a collection.
+        If old IsNot Nothing AndAlso old IsNot PictureBox15.Image Then old.Dispose()
 
     End Sub
 

@@ -232,7 +232,10 @@ Partial Public Class Form1
         ' Resets the cycle so the first Sun photo and the index agree. The next press of Button12
         ' then shows sole1.
         foto = 0
+        Dim old As Image = PictureBox6.Image
         PictureBox6.Image = New Bitmap(dir & "/sole0.jpg")
+        ' The replaced photo is disposed now, so its memory and file are not held until a collection.
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -303,6 +306,7 @@ Partial Public Class Form1
     ''' Values of foto outside 0 to 4 match no Case and leave the current image in place.
     ''' </summary>
     Private Sub vissole()
+        Dim old As Image = PictureBox6.Image
         Select Case foto
             Case 0
                 PictureBox6.Image = New Bitmap(dir & "/sole0.jpg")
@@ -315,6 +319,8 @@ Partial Public Class Form1
             Case 4
                 PictureBox6.Image = New Bitmap(dir & "/sole4.jpg")
         End Select
+        ' The replaced photo is disposed now, so its memory and file are not held until a collection.
+        If old IsNot Nothing AndAlso old IsNot PictureBox6.Image Then old.Dispose()
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
@@ -544,6 +550,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub vispianet()
         'visualizza foto
+        Dim old As Image = PictureBox15.Image
         Select Case foto
             Case 0
                 PictureBox15.Image = New Bitmap(dir & "/" & pianeta & "0.jpg")
@@ -556,6 +563,8 @@ Partial Public Class Form1
             Case 4
                 PictureBox15.Image = New Bitmap(dir & "/" & pianeta & "4.jpg")
         End Select
+        ' The replaced photo is disposed now, so its memory and file are not held until a collection.
+        If old IsNot Nothing AndAlso old IsNot PictureBox15.Image Then old.Dispose()
     End Sub
 
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
