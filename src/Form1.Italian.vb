@@ -32,14 +32,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim s As Drawing.Rectangle
+        Dim rect As Drawing.Rectangle
 
         ' The test uses the primary screen's bounds, not the form's size, so resizing the window
         ' never changes the result by itself.
-        s = Windows.Forms.Screen.PrimaryScreen.Bounds
+        rect = Windows.Forms.Screen.PrimaryScreen.Bounds
 
         ' Panel19 is hidden only when the primary screen is taller than it is wide.
-        If s.Height > Windows.Forms.Screen.PrimaryScreen.Bounds.Width Then
+        If rect.Height > rect.Width Then
             Panel19.Visible = False
         Else
             Panel19.Visible = True

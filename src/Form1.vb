@@ -170,7 +170,7 @@ Partial Public Class Form1
         ' This tests the orientation of the primary screen, not the size of the form. Panel19 is
         ' hidden only when the screen is taller than it is wide. A square screen counts as
         ' landscape.
-        If (rect.Height > Screen.PrimaryScreen.Bounds.Width) Then
+        If (rect.Height > rect.Width) Then
             Panel19.Visible = False
         Else
             Panel19.Visible = True
